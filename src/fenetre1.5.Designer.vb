@@ -1,0 +1,50 @@
+Partial Class fenetre1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AfficherLesDerniéresInformationsDisponiblesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents QuitterLapplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÀQuoiSertCeMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÀProposToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NousInformerDeLaFormationDunOrageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents afficher_site_internet As System.Windows.Forms.PictureBox
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents temps_maj_infobulle_statut As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AucuneCarteConsultéeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AfficherLeDernierAvisDalertePubliéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NousInformerDeLaFormationDunOrageEtPasserUneInfobulleToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents resultat_verification_update As System.Windows.Forms.Label
+    Friend WithEvents Actualites As System.Windows.Forms.Label
+    Friend WithEvents saviez_vous As System.Windows.Forms.Label
+    Friend WithEvents resultat_message_alerte As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsAvancéesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents temps_maj_infobulle_statut_maj As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TourIntroductionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Introduction_Tour_Start As System.Windows.Forms.Timer
+    Friend WithEvents FichierToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccueilZENRETIXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RéactualiserLesDonnéesTéléchargéesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents QuitterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlerterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnvoyerUnMailToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditerUnRapportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NousInformerDeLaFormationDunPhénomèneDangereuxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DepuisLaMessagerieParDéfautToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DepuisHotmailInternetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DepuisOfficeOutlookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DepuisWindowsLiveMailToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AffichageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarreDoutilsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HorlogeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents InformationsDaffichageTemporaireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutilsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

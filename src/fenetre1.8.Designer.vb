@@ -1,0 +1,61 @@
+Partial Class fenetre1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl9 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage26 As System.Windows.Forms.TabPage
+    Friend WithEvents WebBrowser15 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TabPage27 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage28 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl10 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage29 As System.Windows.Forms.TabPage
+    Friend WithEvents WebBrowser12 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TabPage30 As System.Windows.Forms.TabPage
+    Friend WithEvents WebBrowser121 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TabPage31 As System.Windows.Forms.TabPage
+    Friend WithEvents ProgressBar10 As System.Windows.Forms.ProgressBar
+    Friend WithEvents WebBrowser11 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser111 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser112 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser9 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser91 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents actualisation16 As System.Windows.Forms.Button
+    Friend WithEvents Radiosondage_bordeaux As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser16 As System.Windows.Forms.WebBrowser
+    Friend WithEvents WebBrowser17 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Radiosondage_trappes As System.Windows.Forms.Button
+    Friend WithEvents Radiosondage_ajaccio As System.Windows.Forms.Button
+    Friend WithEvents Radiosondage_nimes As System.Windows.Forms.Button
+    Friend WithEvents Radiosondage_nancy As System.Windows.Forms.Button
+    Friend WithEvents Radiosondage_brest As System.Windows.Forms.Button
+    Friend WithEvents actualisation15 As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser18 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Analyse_850_1 As System.Windows.Forms.Button
+    Friend WithEvents actualisation18 As System.Windows.Forms.Button
+    Friend WithEvents Aide6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Analyse_250 As System.Windows.Forms.Button
+    Friend WithEvents Analyse_500 As System.Windows.Forms.Button
+    Friend WithEvents Analyse_850_2 As System.Windows.Forms.Button
+    Friend WithEvents radiosondage_nom_ville As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button_mail14 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail15 As System.Windows.Forms.Button
+    Friend WithEvents analyse_type As System.Windows.Forms.Label
+    Friend WithEvents Analyse_altitude As System.Windows.Forms.Label
+    Friend WithEvents Button_mail16 As System.Windows.Forms.Button
+    Friend WithEvents Button_mail17 As System.Windows.Forms.Button
+    Friend WithEvents ProgressBar16 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar17 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar18 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar15 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Aide5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Aide7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_explication_relevé_au_sol As System.Windows.Forms.PictureBox
+    Friend WithEvents ImprimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents ImprimerLesLégendesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+
+End Class
