@@ -1,7 +1,7 @@
 Partial Public Class fenetre1
     Inherits System.Windows.Forms.Form
 
-    Private Sub PictureBox18_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox18_Click(sender As Object, e As EventArgs) Handles PictureBox18.Click
         ' Aller à l'onglet "Animations radar impacts de foudre"
         TabControl1.SelectedIndex = 5
         AucuneCarteConsultéeToolStripMenuItem1.Text = "Animations radar impacts de foudre"
@@ -35,15 +35,15 @@ Partial Public Class fenetre1
         My.Settings.Save()
     End Sub
 
-    Private Sub PictureBox20_Click(sender As Object, e As EventArgs)
-        'Aller à l'onglet "images satellites animées FR/EU"
+    Private Sub PictureBox20_Click(sender As Object, e As EventArgs) Handles PictureBox20.Click
+        'Aller à l'onglet "Cartes avancées"
         TabControl1.SelectedIndex = 8
-        AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites animées FR/EU"
+        AucuneCarteConsultéeToolStripMenuItem1.Text = "Cartes avancées"
         My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         My.Settings.Save()
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         ' Rappeler de l'onglet "À lire avant de commencer!"
         TabControl1.SelectedIndex = 0
     End Sub
@@ -99,7 +99,7 @@ Partial Public Class fenetre1
         ToolTip_explication.SetToolTip(Aide7, "Courbe rouge: température" & vbCrLf & "Courbe bleue continue: température du thermomètre mouillé (Theta'w)" & vbCrLf & "Courbe bleue tiretée: température du point de rosée" & vbCrLf & "Courbe magenta tiretée: trajectoire d'une parcelle donnant le CAPE" & vbCrLf & "Courbe beige épaisse: température de l'atmosphère standard OACI" & vbCrLf & "Plcl: Pression du niveau de condensation par soulèvement" & vbCrLf & "Tlcl: Température du niveau de condensation par soulèvement" & vbCrLf & "Shox: Indice de Showalter" & vbCrLf & "Pwat: Eau précipitable potentielle maximale " & vbCrLf & "Cape: Energie convective potentielle disponible" & vbCrLf & "Code de couleur des surfaces :" & vbCrLf & "Jaune: L'espace qui sépare la courbe bleue (Continue) de la courbe d'état (Rouge) est colorié ainsi à l'origine (Voir ci-dessous à vert le cas particulier)." & vbCrLf & "Rouge: L'espace qui sépare l'adiabatique saturée Theta'w10 [°C] de la courbe bleue (Continue) est colorié en rouge, quand cette dernière est déportée vers la droite de cette Theta'w de référence. Plus il y a de rouge, plus la masse d'air est chaude." & vbCrLf & "Bleu: L'espace qui sépare l'adiabatique saturée Theta'w10 [°C] de la courbe bleue (Continue) quand cette dernière est déportée vers la gauche de cette Theta'w de référence. Plus il y a de bleu, plus la masse d'air est froide." & vbCrLf & "Vert: Par le jeu de la superposition des couleurs jaune et bleue, le jaune se transforme en vert qui représente alors l'humidité relative d'une couche d'air froide dont la courbe bleue (Continue) se situe à gauche de la Theta'w10 [°C]." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub WebBrowser1_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         ProgressBar1.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -122,7 +122,7 @@ Partial Public Class fenetre1
         End If
     End Sub
 
-    Private Sub WebBrowser2_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser2_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser2.ProgressChanged
         ProgressBar2.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -156,7 +156,7 @@ Partial Public Class fenetre1
         Me.Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub WebBrowser4_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser4_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser4.ProgressChanged
         ProgressBar4.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -171,7 +171,7 @@ Partial Public Class fenetre1
         End If
     End Sub
 
-    Private Sub WebBrowser5_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser5_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser5.ProgressChanged
         ProgressBar5.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -186,7 +186,7 @@ Partial Public Class fenetre1
         End If
     End Sub
 
-    Private Sub WebBrowser6_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser6_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser6.ProgressChanged
         ProgressBar6.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -201,7 +201,7 @@ Partial Public Class fenetre1
         End If
     End Sub
 
-    Private Sub WebBrowser7_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser7_ProgressChanged(sender As Object, e As WebBrowserProgressChangedEventArgs) Handles WebBrowser7.ProgressChanged
         ProgressBar7.Visible = True
         Dim maximum As Integer = e.MaximumProgress
         Dim valeur As Integer = e.CurrentProgress
@@ -381,16 +381,23 @@ Partial Public Class fenetre1
         monsiteweb.Start()
     End Sub
 
-    Private Sub download_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Friend Sub download_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
         'mise en place d'un lien cliquable
+        Ouvrir_page_web("http://www.editeur-meteo.example/telechargements.html")
+    End Sub
+
+    ''' <summary>
+    ''' Opens a web page in SmartNavigator when the user chose it, else in the default browser.
+    ''' </summary>
+    Friend Sub Ouvrir_page_web(ByVal adresse As String)
         If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator Then
             ' Show comes before Navigate so the form is created and displayed before it is asked
             ' to load the page.
             Navigateur.Show()
-            Navigateur.WebBrowser1.Navigate("http://www.editeur-meteo.example/telechargements.html")
+            Navigateur.WebBrowser1.Navigate(adresse)
         Else
             Dim monsiteweb As New System.Diagnostics.Process
-            monsiteweb.StartInfo.FileName = "http://www.editeur-meteo.example/telechargements.html"
+            monsiteweb.StartInfo.FileName = adresse
             monsiteweb.StartInfo.Verb = "Open"
             monsiteweb.StartInfo.CreateNoWindow = True
             monsiteweb.Start()
@@ -400,7 +407,7 @@ Partial Public Class fenetre1
     ''' <summary>
     ''' Only indexes 1 to 8 are recorded; selecting tab 0 leaves the previous history in place.
     ''' </summary>
-    Private Sub TabControl1_Click(sender As Object, e As EventArgs)
+    Private Sub TabControl1_Click(sender As Object, e As EventArgs) Handles TabControl1.Click
         'Sauvegarde de l'historique de navigation
 
         If TabControl1.SelectedIndex = 1 Then
@@ -428,20 +435,18 @@ Partial Public Class fenetre1
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
 
-        ' The labels for indexes 6 to 8 here differ from those written by the picture handlers for
-        ' the same indexes, so the stored history depends on how the tab was reached.
         If TabControl1.SelectedIndex = 6 Then
-            AucuneCarteConsultéeToolStripMenuItem1.Text = "Image satellite fixe EUROPE"
+            AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites fixes FR/EU"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
 
         If TabControl1.SelectedIndex = 7 Then
-            AucuneCarteConsultéeToolStripMenuItem1.Text = "Image satellite fixe FRANCE"
+            AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites animées FR/EU"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
 
         If TabControl1.SelectedIndex = 8 Then
-            AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites animées FR/EU"
+            AucuneCarteConsultéeToolStripMenuItem1.Text = "Cartes avancées"
             My.Settings.ZENRETIX_SM_historique_carte = AucuneCarteConsultéeToolStripMenuItem1.Text
         End If
         ' Settings are saved on every click, even when no index above matched and nothing changed.
@@ -450,12 +455,12 @@ Partial Public Class fenetre1
     End Sub
 
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles temps_affichage_heure.Tick
         'actualisation de l'heure dans la barre des taches
         heure.Text = Format(TimeOfDay)
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) 'Lancer une mise à jour de l'affichage de certaines pages toutes les 15 minutes. Ouvrir le menu et cliquer sur ouvrir réactualisation automatique.
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles temps_début_actualisation.Tick 'Lancer une mise à jour de l'affichage de certaines pages toutes les 15 minutes. Ouvrir le menu et cliquer sur ouvrir réactualisation automatique.
         ' temps_fin_actualisation is enabled here and started again after the refreshes; its own
         ' tick clears both messages and stops it, so the notice stays visible for one of its
         ' intervals.
@@ -484,6 +489,17 @@ Partial Public Class fenetre1
             ' below.
             My.Computer.Audio.Play(My.Resources.Notify, AudioPlayMode.Background)
         End If
+        Réactualiser_cartes()
+        ' Start comes after all Refresh calls, so the clearing interval counts from the end of
+        ' this tick.
+        temps_fin_actualisation.Start()
+
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes every map of the form, for the automatic and the manual refresh.
+    ''' </summary>
+    Private Sub Réactualiser_cartes()
         ' Every browser on the form is refreshed one after another; a browser added to the form is
         ' not refreshed unless it is added to this list.
         WebBrowser1.Refresh()
@@ -514,16 +530,12 @@ Partial Public Class fenetre1
         Webbrowser_image_1.Refresh()
         Webbrowser_image_2.Refresh()
         Webbrowser_image_3.Refresh()
-        ' Start comes after all Refresh calls, so the clearing interval counts from the end of
-        ' this tick.
-        temps_fin_actualisation.Start()
-
     End Sub
 
     ''' <summary>
     ''' This only clears the refresh messages and stops its own timer; Timer2_Tick restarts it.
     ''' </summary>
-    Private Sub temps_actualisation_Tick(sender As Object, e As EventArgs)
+    Private Sub temps_actualisation_Tick(sender As Object, e As EventArgs) Handles temps_fin_actualisation.Tick
         texte_reactualisation_manuel.Text = ""
         texte_reactualisation_automatique.Text = ""
         miseajour_auto.Visible = False
@@ -534,16 +546,18 @@ Partial Public Class fenetre1
     ''' <summary>
     ''' One-shot: the full tooltips are shown once and the timer stops itself.
     ''' </summary>
-    Private Sub temps_affichage_infobulle_Tick(sender As Object, e As EventArgs)
+    Private Sub temps_affichage_infobulle_Tick(sender As Object, e As EventArgs) Handles temps_affichage_infobulle.Tick
         Infobulles_mode_complet()
         temps_affichage_infobulle.Stop()
+        ' From now on the status is refreshed every 5 minutes between the full checks.
+        temps_maj_infobulle_statut.Start()
     End Sub
 
     ''' <summary>
     ''' Unlike the one-shot timer above, this one keeps running and shows the full tooltips again on
     ''' each tick.
     ''' </summary>
-    Private Sub temps_affichage_infobulle_rappel_Tick(sender As Object, e As EventArgs)
+    Private Sub temps_affichage_infobulle_rappel_Tick(sender As Object, e As EventArgs) Handles temps_affichage_infobulle_rappel.Tick
         Infobulles_mode_complet()
     End Sub
 

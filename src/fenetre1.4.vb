@@ -49,6 +49,8 @@ Partial Public Class fenetre1
                 ' this function again.
                 Application.DoEvents()
             Loop While Not data Is Nothing
+            ' Closing the response frees its connection for the next request to the same server.
+            response.Close()
 
             Return retval
         Catch

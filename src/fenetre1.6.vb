@@ -341,102 +341,7 @@ Partial Public Class fenetre1
 
         My.Settings.ZENRETIX_SM_Redémarrage_sans_confirmation_de_sortie = False
 
-            ' Theme names are compared exactly. A name that matches none of them leaves the
-            ' designer's banners and colours in place.
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème classique" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann1
-                ToolStrip1.BackgroundImage = My.Resources.Bann1_1
-
-
-            End If
-
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème pluvieux (Version 4)" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann3
-                ToolStrip1.BackgroundImage = My.Resources.Bann3_1
-
-
-            End If
-
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème nuageux (Version 4)" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann4
-                ToolStrip1.BackgroundImage = My.Resources.Bann4_1
-
-                Me.BackColor = Color.WhiteSmoke
-
-
-            End If
-
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème coucher de soleil (Version 4.5)" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann5
-                ToolStrip1.BackgroundImage = My.Resources.Bann5_1
-
-                Me.BackColor = Color.FromArgb(223, 202, 120)
-
-            End If
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème orage d'été (Version 4.7)" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann6
-                ToolStrip1.BackgroundImage = My.Resources.Bann6_1
-                Me.BackColor = Color.FromArgb(209, 215, 226)
-
-            End If
-
-
-            ' Only this theme and the two that follow switch the toolbar text to white; the other
-            ' themes keep the designer colour.
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème métallique (Version 4.7)" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann7
-                ToolStrip1.BackgroundImage = My.Resources.BannSmartNavig
-
-                Me.BackColor = Color.FromArgb(226, 236, 236)
-
-                ToolStripButton_Accueil.ForeColor = Color.White
-                ToolStripButton_Alerterparmail.ForeColor = Color.White
-                ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
-                ToolStripButton_Editerunrapport.ForeColor = Color.White
-                ToolStripButton_Reporterunbug.ForeColor = Color.White
-                ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
-                ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
-                ToolStripButton_alerte.ForeColor = Color.White
-            End If
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème ciel bleu" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann8
-                ToolStrip1.BackgroundImage = My.Resources.Bann8_1
-                Me.BackColor = Color.FromArgb(226, 236, 236)
-
-                ToolStripButton_Accueil.ForeColor = Color.White
-                ToolStripButton_Alerterparmail.ForeColor = Color.White
-                ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
-                ToolStripButton_Editerunrapport.ForeColor = Color.White
-                ToolStripButton_Reporterunbug.ForeColor = Color.White
-                ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
-                ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
-                ToolStripButton_alerte.ForeColor = Color.White
-
-
-            End If
-
-            If My.Settings.ZENRETIX_SM_choix_theme = "Thème orageux" Then
-
-                MenuStrip1.BackgroundImage = My.Resources.Bann9
-                ToolStrip1.BackgroundImage = My.Resources.Bann9_1
-                Me.BackColor = Color.FromArgb(226, 236, 236)
-                ToolStripButton_Accueil.ForeColor = Color.White
-                ToolStripButton_Alerterparmail.ForeColor = Color.White
-                ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
-                ToolStripButton_Editerunrapport.ForeColor = Color.White
-                ToolStripButton_Reporterunbug.ForeColor = Color.White
-                ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
-                ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
-                ToolStripButton_alerte.ForeColor = Color.White
-
-            End If
+            Appliquer_thème()
             ToolStrip1.Visible = My.Settings.ToolStrip1_Visible
             ' A Windows Forms Timer rejects an interval below 1 with ArgumentOutOfRangeException,
             ' so the stored value must be at least 1. The interval is set before Enabled so the
@@ -469,5 +374,106 @@ Partial Public Class fenetre1
 
         NotifyIcon1.ContextMenuStrip = ContextMenu1
 
+    End Sub
+    ''' <summary>
+    ''' Applies the saved theme: the banners of the menu and the toolbar, and the window colours.
+    ''' </summary>
+    Private Sub Appliquer_thème()
+        ' Theme names are compared exactly. A name that matches none of them leaves the
+        ' designer's banners and colours in place.
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème classique" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann1
+            ToolStrip1.BackgroundImage = My.Resources.Bann1_1
+
+
+        End If
+
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème pluvieux (Version 4)" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann3
+            ToolStrip1.BackgroundImage = My.Resources.Bann3_1
+
+
+        End If
+
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème nuageux (Version 4)" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann4
+            ToolStrip1.BackgroundImage = My.Resources.Bann4_1
+
+            Me.BackColor = Color.WhiteSmoke
+
+
+        End If
+
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème coucher de soleil (Version 4.5)" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann5
+            ToolStrip1.BackgroundImage = My.Resources.Bann5_1
+
+            Me.BackColor = Color.FromArgb(223, 202, 120)
+
+        End If
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème orage d'été (Version 4.7)" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann6
+            ToolStrip1.BackgroundImage = My.Resources.Bann6_1
+            Me.BackColor = Color.FromArgb(209, 215, 226)
+
+        End If
+
+
+        ' Only this theme and the two that follow switch the toolbar text to white; the other
+        ' themes keep the designer colour.
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème métallique (Version 4.7)" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann7
+            ToolStrip1.BackgroundImage = My.Resources.BannSmartNavig
+
+            Me.BackColor = Color.FromArgb(226, 236, 236)
+
+            ToolStripButton_Accueil.ForeColor = Color.White
+            ToolStripButton_Alerterparmail.ForeColor = Color.White
+            ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
+            ToolStripButton_Editerunrapport.ForeColor = Color.White
+            ToolStripButton_Reporterunbug.ForeColor = Color.White
+            ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
+            ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
+            ToolStripButton_alerte.ForeColor = Color.White
+        End If
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème ciel bleu" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann8
+            ToolStrip1.BackgroundImage = My.Resources.Bann8_1
+            Me.BackColor = Color.FromArgb(226, 236, 236)
+
+            ToolStripButton_Accueil.ForeColor = Color.White
+            ToolStripButton_Alerterparmail.ForeColor = Color.White
+            ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
+            ToolStripButton_Editerunrapport.ForeColor = Color.White
+            ToolStripButton_Reporterunbug.ForeColor = Color.White
+            ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
+            ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
+            ToolStripButton_alerte.ForeColor = Color.White
+
+
+        End If
+
+        If My.Settings.ZENRETIX_SM_choix_theme = "Thème orageux" Then
+
+            MenuStrip1.BackgroundImage = My.Resources.Bann9
+            ToolStrip1.BackgroundImage = My.Resources.Bann9_1
+            Me.BackColor = Color.FromArgb(226, 236, 236)
+            ToolStripButton_Accueil.ForeColor = Color.White
+            ToolStripButton_Alerterparmail.ForeColor = Color.White
+            ToolStripButton_Réactualiserlesdonnéestéléchargées.ForeColor = Color.White
+            ToolStripButton_Editerunrapport.ForeColor = Color.White
+            ToolStripButton_Reporterunbug.ForeColor = Color.White
+            ToolStripButton_Dernièrecarteconsultée.ForeColor = Color.White
+            ToolStripButton_ZENRETIX_maps.ForeColor = Color.White
+            ToolStripButton_alerte.ForeColor = Color.White
+
+        End If
     End Sub
 End Class

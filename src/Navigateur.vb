@@ -1,0 +1,6 @@
+''' <summary>
+''' ZENRETIX SmartNavigator: le navigateur du programme, où s'ouvrent ses pages web.
+''' </summary>
+Public Class Navigateur
+
+End Class
