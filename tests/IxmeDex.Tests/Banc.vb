@@ -69,10 +69,10 @@ Friend Module Banc
             _serveur = New ServeurWeb.Serveur(0, Contenu, Reçus)
             _serveur.Démarrer()
             Dim dossier As String = _dossier_tests
-            Do Until Directory.Exists(Path.Combine(dossier, "stubs", "bin"))
+            Do Until Directory.Exists(Path.Combine(dossier, "stubs", "hotes"))
                 dossier = Path.GetDirectoryName(dossier.TrimEnd(Path.DirectorySeparatorChar))
             Loop
-            Environment.SetEnvironmentVariable("PATH", Path.Combine(dossier, "stubs", "bin") & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+            Environment.SetEnvironmentVariable("PATH", Path.Combine(dossier, "stubs", "hotes") & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
             Environment.SetEnvironmentVariable("JOURNAL_HOTES", Journal)
         End If
         If Directory.Exists(_racine) Then Directory.Delete(_racine, True)
