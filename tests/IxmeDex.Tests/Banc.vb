@@ -52,7 +52,10 @@ Friend Module Banc
                            Catch ex As Exception
                                erreur = ex
                            Finally
+                               ' A tray icon still shown when the process ends would be removed from a
+                               ' display already gone.
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If TypeOf f Is IxmeDex.fenetre1 Then CType(f, IxmeDex.fenetre1).NotifyIcon1.Visible = False
                                    f.Dispose()
                                Next
                                If Dialogues IsNot Nothing Then Dialogues.Dispose()
