@@ -76,7 +76,7 @@ Public Class Affichage
     End Sub
 
     <Fact>
-    Public Sub Les_legendes_des_cartes_s_impriment_sur_plusieurs_pages()
+    Public Sub Les_legendes_et_la_carte_affichee_s_impriment()
         Sur_fil_UI(Sub()
                        Dim f As IxmeDex.fenetre1 = Fenêtre()
                        Dialogues.Répondre = Function(boîte) DialogResult.Cancel
@@ -94,6 +94,13 @@ Public Class Affichage
                            End Using
                        Loop While page.HasMorePages AndAlso pages < 20
                        Assert.InRange(pages, 2, 19)
+                       ' La carte affichée s'imprime telle qu'elle est à l'écran, à la taille de la
+                       ' fenêtre sous Windows (Mono réduit ce formulaire AutoSize)
+                       f.AutoSize = False
+                       f.ClientSize = New Size(1424, 834)
+                       f.TabControl1.SelectedIndex = 4
+                       f.ImprimerToolStripMenuItem.PerformClick()
+                       Assert.Equal("Radar impacts de foudre", f.PrintDialog1.Document.DocumentName)
                    End Sub)
     End Sub
 
