@@ -23,12 +23,11 @@ Partial Public Class fenetre1
     End Function
 
     ''' <summary>
-    ''' Fills the home tab with the current weather of the chosen city. An unreachable server leaves
-    ''' the labels as they are.
+    ''' Fills the home tab with the current weather of the chosen city; what the server does not give,
+    ''' or a server that cannot be reached, shows "ND".
     ''' </summary>
     Private Sub Exécuter_module_météo()
         Dim valeurs As Dictionary(Of String, String) = Observation_météo()
-        If valeurs.Count = 0 Then Return
         Location_texte.Text = Changer_ville.Text
         Temperature_texte.Text = Valeur_météo(valeurs, "temperature") & "°C"
         température_resentie_résultat.Text = Valeur_météo(valeurs, "ressentie", "°C")
@@ -43,21 +42,16 @@ Partial Public Class fenetre1
         couché_texte.Text = Valeur_météo(valeurs, "coucher")
         observation_heure.Text = Valeur_météo(valeurs, "observation")
         Conditions_actuelles.Text = Valeur_météo(valeurs, "conditions")
-        ' The condition code 0 to 47 names its icon; an unknown code keeps the current icon.
-        Dim icône As Image = Icônes_temps.Images(Valeur_météo(valeurs, "code") & ".bmp")
-        If icône IsNot Nothing Then Icone_météo.Image = icône
+        ' The condition code 0 to 47 names its icon; an unknown code shows none.
+        Icone_météo.Image = Icônes_temps.Images(Valeur_météo(valeurs, "code") & ".bmp")
     End Sub
 
     Private Sub Exécuter_module_météo_direction_vent()
-        Dim valeurs As Dictionary(Of String, String) = Observation_météo()
-        If valeurs.Count = 0 Then Return
-        direction_vent.Image = Icônes_vent.Images(Clé_direction_vent(Valeur_météo(valeurs, "vent_direction")))
+        direction_vent.Image = Icônes_vent.Images(Clé_direction_vent(Valeur_météo(Observation_météo(), "vent_direction")))
     End Sub
 
     Private Sub Exécuter_module_météo_pression()
-        Dim valeurs As Dictionary(Of String, String) = Observation_météo()
-        If valeurs.Count = 0 Then Return
-        logo_pression.Image = Icônes_pression.Images(Clé_tendance_pression(Valeur_météo(valeurs, "pression_tendance")))
+        logo_pression.Image = Icônes_pression.Images(Clé_tendance_pression(Valeur_météo(Observation_météo(), "pression_tendance")))
     End Sub
 
     ''' <summary>

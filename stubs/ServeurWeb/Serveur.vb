@@ -56,6 +56,7 @@ Public Class Serveur
             Try
                 Dim flux As NetworkStream = client.GetStream()
                 Dim demande() As String = LireLigne(flux).Split(" "c)
+                If demande.Length < 2 Then Return
                 Dim longueur As Integer = 0
                 Dim ligne As String = LireLigne(flux)
                 Do While ligne <> ""
@@ -74,7 +75,9 @@ Public Class Serveur
                     Dim corps(longueur - 1) As Byte
                     Dim lus As Integer = 0
                     Do While lus < longueur
-                        lus += flux.Read(corps, lus, longueur - lus)
+                        Dim reçu As Integer = flux.Read(corps, lus, longueur - lus)
+                        If reçu = 0 Then Return
+                        lus += reçu
                     Loop
                     Directory.CreateDirectory(_reçus)
                     Dim nomFichier As String = Interlocked.Increment(_numéro).ToString("0000") & "_" & adresse.Host & "_" & Path.GetFileName(chemin) & ".txt"

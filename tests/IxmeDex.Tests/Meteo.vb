@@ -45,16 +45,19 @@ Public Class Meteo
     End Sub
 
     <Fact>
-    Public Sub Un_serveur_injoignable_laisse_la_meteo_affichee()
+    Public Sub Sans_reponse_du_serveur_la_meteo_de_la_ville_reste_ND()
         Sur_fil_UI(Sub()
                        Dim f As IxmeDex.fenetre1 = Fenêtre()
-                       Dim icône As Image = f.direction_vent.Image
                        Serveur_joignable(False)
                        f.Changer_ville.Text = "Lyon"
                        f.Button1.PerformClick()
-                       Assert.Equal("14°C", f.Temperature_texte.Text)
-                       Assert.Equal("SO", f.vent_direction_resultat.Text)
-                       Assert.Same(icône, f.direction_vent.Image)
+                       Assert.Equal("Lyon", f.Location_texte.Text)
+                       Assert.Equal("ND°C", f.Temperature_texte.Text)
+                       Assert.Equal("ND", f.vent_direction_resultat.Text)
+                       Assert.Equal("ND", f.observation_heure.Text)
+                       Assert.Null(f.Icone_météo.Image)
+                       Assert.True(Même_image(f.Icônes_vent.Images("_18.ND.bmp"), f.direction_vent.Image))
+                       Assert.True(Même_image(f.Icônes_pression.Images("_18.ND.bmp"), f.logo_pression.Image))
                    End Sub)
     End Sub
 
