@@ -132,7 +132,7 @@ Partial Public Class fenetre1
         Ouvrir_page_web("http://www.editeur-meteo.example/don.html")
     End Sub
 
-    Private Sub Actualites_Click(sender As Object, e As EventArgs) Handles Actualites.Click
+    Private Sub Actualites_Click(sender As Object, e As EventArgs) Handles Actualites.Click, afficher_suite_article.Click
         ' L'article complet; la mention "Nouvel article!" disparaît une fois l'article ouvert
         Ouvrir_page_web("http://www.editeur-meteo.example/commons_allversions/actualites/article.htm")
         texte_nouveau1.Visible = False
@@ -157,7 +157,7 @@ Partial Public Class fenetre1
 #End Region
 
 #Region "Mises à jour, licence et ZENRETIX Total Care"
-    Private Sub RechercherDesMisesÀJourToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RechercherDesMisesÀJourToolStripMenuItem.Click
+    Private Sub RechercherDesMisesÀJourToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RechercherDesMisesÀJourToolStripMenuItem.Click, afficher_recherche_maj.Click
         Updateform.Show()
     End Sub
 
