@@ -389,7 +389,7 @@ Partial Public Class fenetre1
     ''' <summary>
     ''' Opens a web page in SmartNavigator when the user chose it, else in the default browser.
     ''' </summary>
-    Friend Sub Ouvrir_page_web(ByVal adresse As String)
+    Private Sub Ouvrir_page_web(ByVal adresse As String)
         If My.Settings.ZENRETIX_SM_Utilisation_de_SmartNavigator Then
             ' Show comes before Navigate so the form is created and displayed before it is asked
             ' to load the page.

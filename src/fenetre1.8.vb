@@ -81,7 +81,6 @@ Partial Public Class fenetre1
         ' Changement de ville
         My.Settings.ZENRETIX_SM_Nom_Ville = Changer_ville.Text
         My.Settings.Save()
-        Location_texte.Text = Changer_ville.Text
         Exécuter_module_météo()
         Exécuter_module_météo_direction_vent()
         Exécuter_module_météo_pression()
