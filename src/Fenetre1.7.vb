@@ -13,6 +13,12 @@ Partial Public Class fenetre1
         My.Settings.Save()
     End Sub
 
+    Private Sub PictureBox15_Click(sender As Object, e As EventArgs) Handles PictureBox15.Click, PictureBox16.Click, PictureBox17.Click, PictureBox19.Click
+        ' Aller à l'onglet des quatre premières cartes (1 à 4), enregistré comme par TabControl1_Click
+        TabControl1.SelectedIndex = Array.IndexOf({PictureBox15, PictureBox16, PictureBox17, PictureBox19}, sender) + 1
+        TabControl1_Click(sender, e)
+    End Sub
+
     ''' <summary>
     ''' This method runs for PictureBox21.Click, whatever its own name says.
     ''' </summary>

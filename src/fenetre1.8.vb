@@ -29,7 +29,7 @@ Partial Public Class fenetre1
     Private Sub Exécuter_module_météo()
         Dim valeurs As Dictionary(Of String, String) = Observation_météo()
         Location_texte.Text = Changer_ville.Text
-        Temperature_texte.Text = Valeur_météo(valeurs, "temperature") & "°C"
+        Temperature_texte.Text = Valeur_météo(valeurs, "temperature", "°C")
         température_resentie_résultat.Text = Valeur_météo(valeurs, "ressentie", "°C")
         humidité_resultat.Text = Valeur_météo(valeurs, "humidite", "%")
         rosée_resultat.Text = Valeur_météo(valeurs, "rosee", "°C")

@@ -20,6 +20,8 @@ Public Class Serveur
         _écoute = New TcpListener(IPAddress.Loopback, port)
         _contenu = contenu
         _reçus = reçus
+        ' Les messages déjà reçus restent : la numérotation reprend après le plus grand numéro
+        If Directory.Exists(reçus) Then _numéro = Directory.GetFiles(reçus).Select(Function(f) CInt(Val(Path.GetFileName(f)))).DefaultIfEmpty().Max()
     End Sub
 
     Public ReadOnly Property Port As Integer

@@ -94,10 +94,7 @@ Public Class Affichage
                            End Using
                        Loop While page.HasMorePages AndAlso pages < 20
                        Assert.InRange(pages, 2, 19)
-                       ' La carte affichée s'imprime telle qu'elle est à l'écran, à la taille de la
-                       ' fenêtre sous Windows (Mono réduit ce formulaire AutoSize)
-                       f.AutoSize = False
-                       f.ClientSize = New Size(1424, 834)
+                       ' La carte affichée s'imprime telle qu'elle est à l'écran
                        f.TabControl1.SelectedIndex = 4
                        f.ImprimerToolStripMenuItem.PerformClick()
                        Assert.Equal("Radar impacts de foudre", f.PrintDialog1.Document.DocumentName)
@@ -130,6 +127,8 @@ Public Class Affichage
                        Assert.True(IxmeDex.My.MyProject.Forms.Navigateur.Visible)
                        f.ÀProposDeCeLogicielToolStripMenuItem.PerformClick()
                        Assert.Contains("ZENRETIX Surveillance météorologique 5.6 Professional", Dialogues.Tout)
+                       ' La boîte nomme la version du programme démarré (ici, celle du lanceur des tests)
+                       Assert.Equal("5.6.0.0", GetType(IxmeDex.fenetre1).Assembly.GetName().Version.ToString())
                    End Sub)
     End Sub
 

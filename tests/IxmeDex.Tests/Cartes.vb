@@ -14,6 +14,17 @@ Public Class Cartes
 
                        Dim suivante As IxmeDex.fenetre1 = Fenêtre()
                        Assert.Equal("Animations radar impacts de foudre", suivante.AucuneCarteConsultéeToolStripMenuItem1.Text)
+
+                       ' Les raccourcis des quatre premières cartes, dans l'ordre de la colonne
+                       Dim onglet As Integer = 0
+                       For Each raccourci As PictureBox In {suivante.PictureBox15, suivante.PictureBox16, suivante.PictureBox17, suivante.PictureBox19}
+                           onglet += 1
+                           Cliquer(raccourci)
+                           Assert.Equal(onglet, suivante.TabControl1.SelectedIndex)
+                           suivante.ToolStripButton_Accueil.PerformClick()
+                           suivante.AucuneCarteConsultéeToolStripMenuItem1.PerformClick()
+                           Assert.Equal(onglet, suivante.TabControl1.SelectedIndex)
+                       Next
                    End Sub)
     End Sub
 

@@ -52,7 +52,7 @@ Public Class Meteo
                        f.Changer_ville.Text = "Lyon"
                        f.Button1.PerformClick()
                        Assert.Equal("Lyon", f.Location_texte.Text)
-                       Assert.Equal("ND°C", f.Temperature_texte.Text)
+                       Assert.Equal("ND", f.Temperature_texte.Text)
                        Assert.Equal("ND", f.vent_direction_resultat.Text)
                        Assert.Equal("ND", f.observation_heure.Text)
                        Assert.Null(f.Icone_météo.Image)
