@@ -114,9 +114,7 @@ Partial Public Class fenetre1
         ' valeur is positive.
         If valeur <= 0 Then
             ProgressBar1.Value = 0
-            ' This bar stays visible after a reset, while the other handlers hide their bar in the
-            ' same case.
-            ProgressBar1.Visible = True
+            ProgressBar1.Visible = False
         Else
             ' The VB "/" operator divides as Double, so valeur / maximum keeps its fraction; with
             ' Maximum 100, valeur 3 and maximum 8 this gives 37.5, floored to 37.
@@ -385,6 +383,7 @@ Partial Public Class fenetre1
         monsiteweb.StartInfo.Verb = "Open"
         monsiteweb.StartInfo.CreateNoWindow = True
         monsiteweb.Start()
+        monsiteweb.Dispose()
     End Sub
 
     Friend Sub download_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
@@ -407,6 +406,7 @@ Partial Public Class fenetre1
             monsiteweb.StartInfo.Verb = "Open"
             monsiteweb.StartInfo.CreateNoWindow = True
             monsiteweb.Start()
+            monsiteweb.Dispose()
         End If
     End Sub
 

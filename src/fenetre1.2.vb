@@ -596,7 +596,7 @@ Partial Public Class fenetre1
         '
         Me.ZENRETIXSmartNavigatorToolStripMenuItem.Image = CType(resources.GetObject("ZENRETIXSmartNavigatorToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ZENRETIXSmartNavigatorToolStripMenuItem.Name = "ZENRETIXSmartNavigatorToolStripMenuItem"
-        Me.ZENRETIXSmartNavigatorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.W), System.Windows.Forms.Keys)
+        Me.ZENRETIXSmartNavigatorToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         Me.ZENRETIXSmartNavigatorToolStripMenuItem.Size = New System.Drawing.Size(271, 22)
         Me.ZENRETIXSmartNavigatorToolStripMenuItem.Text = "ZENRETIX SmartNavigator"
         '

@@ -182,7 +182,7 @@ Partial Public Class fenetre1
                             My.Settings.Save()
                         ElseIf resultat_message_alerte.Text = My.Settings.ZENRETIX_SM_Autorisation_messages_alerte Then
                             NotifyIcon1.ShowBalloonTip(3000, "Alerte météorologique:", GetHTMLPage("http://www.meteo-bulles.example/commons_allversions/infos_bulles/alertes_meteo.htm"), ToolTipIcon.Warning)
-                            Me.Text = "ZENRETIX Surveillance météorologique 5.6 Professional - ALERTE EN COURS... [1 message] - Nouvelle mise à jour disponible!"
+                            Me.Text = "ZENRETIX Surveillance météorologique 5.6 Professional - ALERTE EN COURS... - Nouvelle mise à jour disponible!"
                             ' Both the alert and the update use the update icon, so the pending
                             ' update decides the icon even when an alert is active.
                             NotifyIcon1.Text = "1 mise à jour disponible" & " - 1 alerte"
@@ -403,7 +403,7 @@ Partial Public Class fenetre1
                     ToolStripSeparator_update.Visible = True
                 ElseIf resultat_message_infos.Text = My.Settings.ZENRETIX_SM_Autorisation_messages_infos Then
                     NotifyIcon1.Text = "1 mise à jour disponible - 1 message"
-                    Me.Text = "ZENRETIX Surveillance météorologique 5.6 Professional - ALERTE EN COURS... [1 message] - Nouvelle mise à jour disponible!"
+                    Me.Text = "ZENRETIX Surveillance météorologique 5.6 Professional - [1 message] - Nouvelle mise à jour disponible!"
                     ToolStripButton_alerte.Text = "Dernière alerte météorologique"
                     NotifyIcon1.Icon = My.Resources.notifyicon_maj
                     MettreÀJourLapplicationToolStripMenuItem.Visible = True

@@ -23,6 +23,10 @@ Public Class Infobulles
                        Tic(f.Timer3_alerte_global)
                        Assert.False(f.Timer1_alerte.Enabled Or f.Timer2_alerte.Enabled Or f.Timer3_alerte_global.Enabled)
                        Assert.NotEqual(Color.Red, f.ToolStripButton_alerte.BackColor)
+                       ' Avec une mise à jour en attente, l'alerte seule ne compte aucun message
+                       Page(MISE_A_JOUR, "5.6.1")
+                       Tic(f.temps_affichage_infobulle_rappel)
+                       Assert.Equal("ZENRETIX Surveillance météorologique 5.6 Professional - ALERTE EN COURS... - Nouvelle mise à jour disponible!", f.Text)
                    End Sub)
     End Sub
 
@@ -42,6 +46,7 @@ Public Class Infobulles
                        Page(MISE_A_JOUR, "5.6.1")
                        Tic(f.temps_maj_infobulle_statut)
                        Assert.Equal("1 mise à jour disponible - 1 message", f.NotifyIcon1.Text)
+                       Assert.Equal("ZENRETIX Surveillance météorologique 5.6 Professional - [1 message] - Nouvelle mise à jour disponible!", f.Text)
                        Assert.True(f.MettreÀJourLapplicationToolStripMenuItem.Available)
                    End Sub)
     End Sub
