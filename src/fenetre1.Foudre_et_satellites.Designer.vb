@@ -5,7 +5,7 @@ Partial Class fenetre1
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponent_foudre_et_satellites()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fenetre1))
         Me.WebBrowser4.Size = New System.Drawing.Size(693, 685)
         Me.WebBrowser4.TabIndex = 2

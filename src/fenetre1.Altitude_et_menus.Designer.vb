@@ -6,7 +6,7 @@ Partial Public Class fenetre1
     ''' NE PAS MODIFIER cette méthode avec l'éditeur de code.
     '''</summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponent_altitude_et_menus()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fenetre1))
         Me.WebBrowser15.MinimumSize = New System.Drawing.Size(20, 20)
         Me.WebBrowser15.Name = "WebBrowser15"

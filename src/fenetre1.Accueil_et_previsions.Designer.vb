@@ -5,7 +5,7 @@ Partial Class fenetre1
     'Elle peut être modifiée à l'aide du Concepteur de formulaires Windows.  
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponent_accueil_et_prévisions()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fenetre1))
         Me.humidité_texte.Size = New System.Drawing.Size(57, 13)
         Me.humidité_texte.TabIndex = 70

@@ -945,10 +945,10 @@ Partial Class fenetre1
         Me.humidité_texte.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.humidité_texte.Location = New System.Drawing.Point(225, 394)
         Me.humidité_texte.Name = "humidité_texte"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeComponent_accueil_et_prévisions()
+        InitializeComponent_foudre_et_satellites()
+        InitializeComponent_altitude_et_menus()
+        InitializeComponent_menus_et_minuteurs()
     End Sub
 
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
