@@ -78,14 +78,14 @@ Partial Public Class fenetre1
     ''' The legends that the help bubbles Aide0 to Aide7 show, one after another.
     ''' </summary>
     Friend Function Légendes_des_cartes() As String
-        Aide_Click(Aide0, EventArgs.Empty)
-        Aide1_Click(Aide1, EventArgs.Empty)
-        Aide2_Click(Aide2, EventArgs.Empty)
-        Aide3_Click(Aide3, EventArgs.Empty)
-        Aide4_Click(Aide4, EventArgs.Empty)
-        Aide5_Click(Aide5, EventArgs.Empty)
-        Aide6_Click(Aide6, EventArgs.Empty)
-        Aide7_Click(Aide7, EventArgs.Empty)
+        Aide0_MouseHover(Aide0, EventArgs.Empty)
+        Aide1_MouseHover(Aide1, EventArgs.Empty)
+        Aide2_MouseHover(Aide2, EventArgs.Empty)
+        Aide3_MouseHover(Aide3, EventArgs.Empty)
+        Aide4_MouseHover(Aide4, EventArgs.Empty)
+        Aide5_MouseHover(Aide5, EventArgs.Empty)
+        Aide6_MouseHover(Aide6, EventArgs.Empty)
+        Aide7_MouseHover(Aide7, EventArgs.Empty)
         Dim légendes As String = ""
         For Each aide As PictureBox In {Aide0, Aide1, Aide2, Aide3, Aide4, Aide5, Aide6, Aide7}
             légendes &= ToolTip_explication.GetToolTip(aide) & vbCrLf & vbCrLf

@@ -19,10 +19,7 @@ Partial Public Class fenetre1
         TabControl1_Click(sender, e)
     End Sub
 
-    ''' <summary>
-    ''' This method runs for PictureBox21.Click, whatever its own name says.
-    ''' </summary>
-    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
+    Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
         ' Aller à l'onglet "images satellites fixes FR/EU"
         TabControl1.SelectedIndex = 6
         AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites fixes FR/EU"
@@ -30,10 +27,7 @@ Partial Public Class fenetre1
         My.Settings.Save()
     End Sub
 
-    ''' <summary>
-    ''' This method runs for PictureBox22.Click, whatever its own name says.
-    ''' </summary>
-    Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
+    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
         'Aller à l'onglet "images satellites animées FR/EU"
         TabControl1.SelectedIndex = 7
         AucuneCarteConsultéeToolStripMenuItem1.Text = "Images satellites animées FR/EU"
@@ -55,10 +49,9 @@ Partial Public Class fenetre1
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this runs on MouseHover; SetToolTip replaces any text already set for
-    ''' Aide0, so repeated hovers do not stack.
+    ''' SetToolTip replaces any text already set for Aide0, so repeated hovers do not stack.
     ''' </summary>
-    Private Sub Aide_Click(sender As Object, e As EventArgs) Handles Aide0.MouseHover
+    Private Sub Aide0_MouseHover(sender As Object, e As EventArgs) Handles Aide0.MouseHover
         'info bulle de l'onglet "prévisions radar"
         ToolTip_explication.SetToolTip(Aide0, "Période de validité d'une carte : indiquée après ''VALID:'', sous la forme date-mois/heure TU. Entre parenthèses figure l'heure d'initialisation du modèle (..z), et l'échéance (T+..)." & vbCrLf & "L'indice MT est proportionnel à l'instabilité." & vbCrLf & "ISOLD (Pour ""isolated""): Orages isolés. Au maximum 24% de la zone affectée." & vbCrLf & "FEW: Orages peu nombreux. Entre 25 et 49% de la zone affectée." & vbCrLf & "SCT (Pour ""scattered""): Orages nombreux. Entre 50 et 74% de la zone affectée." & vbCrLf & "NMRS (Pour ""numerous""): Orages très nombreux. Entre 75 à 100% de la zone affectée." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
@@ -66,22 +59,22 @@ Partial Public Class fenetre1
     ''' <summary>
     ''' Aide1, Aide3 and Aide4 use the same text; changing one legend means changing all three.
     ''' </summary>
-    Private Sub Aide1_Click(sender As Object, e As EventArgs) Handles Aide1.MouseHover
+    Private Sub Aide1_MouseHover(sender As Object, e As EventArgs) Handles Aide1.MouseHover
         'info bulle de l'onglet "prévisions radar"
         ToolTip_explication.SetToolTip(Aide1, "Les couleurs des impacts sont à mettre en lien avec la légende à droite." & vbCrLf & "Les couleurs indiquent depuis combien de temps l'impact à eu lieu par rapport à l'heure ""T"" en haut à droite." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub Aide2_Click(sender As Object, e As EventArgs) Handles Aide2.MouseHover
+    Private Sub Aide2_MouseHover(sender As Object, e As EventArgs) Handles Aide2.MouseHover
         'info bulle de l'onglet "prévisions radar"
         ToolTip_explication.SetToolTip(Aide2, "Les couleurs des impacts sont à mettre en lien avec la légende à droite." & vbCrLf & "Les couleurs indiquent l'intensité des orages en fonction des impacts de foudre." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub Aide3_Click(sender As Object, e As EventArgs) Handles Aide3.MouseHover
+    Private Sub Aide3_MouseHover(sender As Object, e As EventArgs) Handles Aide3.MouseHover
         'info bulle de l'onglet "prévisions radar"
         ToolTip_explication.SetToolTip(Aide3, "Les couleurs des impacts sont à mettre en lien avec la légende à droite." & vbCrLf & "Les couleurs indiquent depuis combien de temps l'impact à eu lieu par rapport à l'heure ""T"" en haut à droite." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub Aide4_Click(sender As Object, e As EventArgs) Handles Aide4.MouseHover
+    Private Sub Aide4_MouseHover(sender As Object, e As EventArgs) Handles Aide4.MouseHover
         'info bulle de l'onglet "prévisions radar"
         ToolTip_explication.SetToolTip(Aide4, "Les couleurs des impacts sont à mettre en lien avec la légende à droite." & vbCrLf & "Les couleurs indiquent depuis combien de temps l'impact à eu lieu par rapport à l'heure ""T"" en haut à droite." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
@@ -90,17 +83,17 @@ Partial Public Class fenetre1
     ''' The legend is a single string joined with vbCrLf; each line break is part of the displayed
     ''' tooltip.
     ''' </summary>
-    Private Sub Aide5_Click(sender As Object, e As EventArgs) Handles Aide5.MouseHover
+    Private Sub Aide5_MouseHover(sender As Object, e As EventArgs) Handles Aide5.MouseHover
         'info bulle de l'onglet "NOAA / anaylse modèle"
         ToolTip_explication.SetToolTip(Aide5, "Analyse de surface avec relevés METAR." & vbCrLf & "Rouge (Haut-gauche): température en degré Celsius." & vbCrLf & "Vert (Bas-gauche): température du point de rosée en degré Celsius." & vbCrLf & "Bleu (Haut-droit): pression au niveau moyen de la mer abrégée en hPa (=mb) abrégé. Pour connaître la valeur, il faut ajouter soit un 9 ou un 10 en avant de la valeur affichée, et diviser la valeur par 10. Un seul de ces choix donnera une valeur réaliste." & vbCrLf & "Magenta (Centre-gauche): symbole temps présent." & vbCrLf & "Bleu (Centre): couverture nuageuse en octa." & vbCrLf & "Bleu (Barbule): direction et vitesse du vent en noeuds." & vbCrLf & "Orange: tendance de pression des derniers 3h en dixièmes de hPa." & vbCrLf & "Mauve (Gauche-haut-gauche): Rafale du vent en noeuds." & vbCrLf & "Haut-centre et bas-centre (Quelques stations): symboles type de nuages." & vbCrLf & "Lignes noires: pression (hPa=mb) intervalle 4 hPa, analysée avec l'algorithme de Barnes à partir des observations de surface et first guess de données modèles." & vbCrLf & "Lignes pointillées rouges: hauteur du géopotentiel à 500 hPa intervalle 6 dam, analysée avec l'algorithme de Barnes à partir des observations en altitude et first guess de données modèles." & vbCrLf & vbCrLf & "Exemple de décodage de l'identification de la date et l'heure de la carte:" & vbCrLf & "sfc = Données de surface" & vbCrLf & "100711/0800: année=2010; mois=07 (July); jour=11; 0800=08:00 UTC" & vbCrLf & "upa = Données en altitude" & vbCrLf & "100711/00: année=2010; mois=07 (July); jour=11; 00=00 UTC" & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub Aide6_Click(sender As Object, e As EventArgs) Handles Aide6.MouseHover
+    Private Sub Aide6_MouseHover(sender As Object, e As EventArgs) Handles Aide6.MouseHover
         'info bulle de l'onglet "NOAA / anaylse modèle"
         ToolTip_explication.SetToolTip(Aide6, "850 hPa : analyse des théta'w + géopotentiel mesurés par les ballons-sondes (00h TU et 12h TU)" & vbCrLf & "850 hPa : analyse des températures + géopotentiel mesurés par les ballons-sondes (00h TU et 12h TU)" & vbCrLf & "500 hPa : analyse des températures + géopotentiel mesurés par les ballons-sondes (00h TU et 12h TU)" & vbCrLf & "250 hPa : analyse des vents + géopotentiel mesurés par les ballons-sondes (00h TU et 12h TU)" & vbCrLf & "Haut-gauche: température en degré Celsius." & vbCrLf & "Bas-gauche: point de rosée en degrée Celsius." & vbCrLf & "Haut-droit: hauteur du géopotentiel abrégée (Les trois derniers chiffres de la valeur). Si plus bas que 500 hPa, la valeur est en mètre, sinon en dam." & vbCrLf & "Barbule: vitesse et direction du vent en noeuds" & vbCrLf & "Lignes noires continues: hauteur du géopotentiel chaque 6 dam analysée avec l'algorithme de Barnes à partir des observations en altitude et first guess de données modèles." & vbCrLf & "Lignes noires pointillées (Remplissage coloré): température chaque 4 degré Celsius analysée avec l'algorithme de Barnes à partir des observations en altitude et first guess de données modèles." & vbCrLf & vbCrLf & "Exemple de décodage de l'identification de la date et l'heure de la carte:" & vbCrLf & "100710/2000: Année=2010; Mois=07 (July); Jour=10; 1200=12:00 UTC" & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
 
-    Private Sub Aide7_Click(sender As Object, e As EventArgs) Handles Aide7.MouseHover
+    Private Sub Aide7_MouseHover(sender As Object, e As EventArgs) Handles Aide7.MouseHover
         'Info bulle de l'onglet "Sondages en altitude Le SkewT logP (Stüve)"
         ToolTip_explication.SetToolTip(Aide7, "Courbe rouge: température" & vbCrLf & "Courbe bleue continue: température du thermomètre mouillé (Theta'w)" & vbCrLf & "Courbe bleue tiretée: température du point de rosée" & vbCrLf & "Courbe magenta tiretée: trajectoire d'une parcelle donnant le CAPE" & vbCrLf & "Courbe beige épaisse: température de l'atmosphère standard OACI" & vbCrLf & "Plcl: Pression du niveau de condensation par soulèvement" & vbCrLf & "Tlcl: Température du niveau de condensation par soulèvement" & vbCrLf & "Shox: Indice de Showalter" & vbCrLf & "Pwat: Eau précipitable potentielle maximale " & vbCrLf & "Cape: Energie convective potentielle disponible" & vbCrLf & "Code de couleur des surfaces :" & vbCrLf & "Jaune: L'espace qui sépare la courbe bleue (Continue) de la courbe d'état (Rouge) est colorié ainsi à l'origine (Voir ci-dessous à vert le cas particulier)." & vbCrLf & "Rouge: L'espace qui sépare l'adiabatique saturée Theta'w10 [°C] de la courbe bleue (Continue) est colorié en rouge, quand cette dernière est déportée vers la droite de cette Theta'w de référence. Plus il y a de rouge, plus la masse d'air est chaude." & vbCrLf & "Bleu: L'espace qui sépare l'adiabatique saturée Theta'w10 [°C] de la courbe bleue (Continue) quand cette dernière est déportée vers la gauche de cette Theta'w de référence. Plus il y a de bleu, plus la masse d'air est froide." & vbCrLf & "Vert: Par le jeu de la superposition des couleurs jaune et bleue, le jaune se transforme en vert qui représente alors l'humidité relative d'une couche d'air froide dont la courbe bleue (Continue) se situe à gauche de la Theta'w10 [°C]." & vbCrLf & vbCrLf & "Pour imprimer cette légende: Sur l'écran principal: ? > Imprimer les légendes ""Pour comprendre les cartes"".")
     End Sub
@@ -461,12 +454,12 @@ Partial Public Class fenetre1
     End Sub
 
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles temps_affichage_heure.Tick
+    Private Sub temps_affichage_heure_Tick(sender As Object, e As EventArgs) Handles temps_affichage_heure.Tick
         'actualisation de l'heure dans la barre des taches
         heure.Text = Format(TimeOfDay)
     End Sub
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles temps_début_actualisation.Tick 'Lancer une mise à jour de l'affichage de certaines pages toutes les 15 minutes. Ouvrir le menu et cliquer sur ouvrir réactualisation automatique.
+    Private Sub temps_début_actualisation_Tick(sender As Object, e As EventArgs) Handles temps_début_actualisation.Tick 'Lancer une mise à jour de l'affichage de certaines pages toutes les 15 minutes. Ouvrir le menu et cliquer sur ouvrir réactualisation automatique.
         ' temps_fin_actualisation is enabled here and started again after the refreshes; its own
         ' tick clears both messages and stops it, so the notice stays visible for one of its
         ' intervals.
@@ -539,9 +532,9 @@ Partial Public Class fenetre1
     End Sub
 
     ''' <summary>
-    ''' This only clears the refresh messages and stops its own timer; Timer2_Tick restarts it.
+    ''' This only clears the refresh messages and stops its own timer; temps_début_actualisation_Tick restarts it.
     ''' </summary>
-    Private Sub temps_actualisation_Tick(sender As Object, e As EventArgs) Handles temps_fin_actualisation.Tick
+    Private Sub temps_fin_actualisation_Tick(sender As Object, e As EventArgs) Handles temps_fin_actualisation.Tick
         texte_reactualisation_manuel.Text = ""
         texte_reactualisation_automatique.Text = ""
         miseajour_auto.Visible = False
@@ -570,7 +563,7 @@ Partial Public Class fenetre1
     ''' <summary>
     ''' This repeating timer refreshes the status tooltip on every tick.
     ''' </summary>
-    Private Sub temps_maj_infobulle_status_Tick(sender As Object, e As EventArgs) Handles temps_maj_infobulle_statut.Tick
+    Private Sub temps_maj_infobulle_statut_Tick(sender As Object, e As EventArgs) Handles temps_maj_infobulle_statut.Tick
         infobulle_maj_statut()
     End Sub
 
@@ -616,7 +609,7 @@ Partial Public Class fenetre1
     ''' This is saved on every tick, so after an abrupt stop the stored date and time are those of
     ''' the last tick, accurate only to the timer interval.
     ''' </summary>
-    Private Sub Gestion_arrêt_inccorect_Tick(sender As Object, e As EventArgs) Handles Gestion_arrêt_incorrect.Tick
+    Private Sub Gestion_arrêt_incorrect_Tick(sender As Object, e As EventArgs) Handles Gestion_arrêt_incorrect.Tick
         ' Date and time are kept in two separate settings; a reader must combine both to get the
         ' moment of the last tick.
         My.Settings.ZENRETIX_SM_Date_dernier_arrêt_incorrect = Today
