@@ -181,10 +181,10 @@ Partial Public Class fenetre1
             ' first. Windows accepts a window's thumbnail button set once, with at most seven
             ' buttons, so later changes should alter these buttons rather than add new ones.
             Microsoft.WindowsAPICodePack.Taskbar.TaskbarManager.Instance.ThumbnailToolBars.AddButtons(Me.Handle, btn1, btn2, btn3, btn4)
-            AddHandler btn1.Click, New EventHandler(Of Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)(AddressOf Button_maps_Click)
-            AddHandler btn2.Click, New EventHandler(Of Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)(AddressOf Button_storm_Click)
-            AddHandler btn3.Click, New EventHandler(Of Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)(AddressOf Button_navig_Click)
-            AddHandler btn4.Click, New EventHandler(Of Microsoft.WindowsAPICodePack.Taskbar.ThumbnailButtonClickedEventArgs)(AddressOf Button_help_Click)
+            AddHandler btn1.Click, AddressOf Button_maps_Click
+            AddHandler btn2.Click, AddressOf Button_storm_Click
+            AddHandler btn3.Click, AddressOf Button_navig_Click
+            AddHandler btn4.Click, AddressOf Button_help_Click
         End If
 
     End Sub
